@@ -10,6 +10,8 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly form As New Form1()
+    Private ReadOnly colourLists As String() = {"Standartni_Combo", "Seriove_Combo", "Paralelni_Combo"}
+    Private ReadOnly calculateButtons As String() = {"Standart_Vypocitej", "Seriovi_Vypocitej", "Paralelni_Vypocitej"}
 
     Public Sub New()
         form.Show()
@@ -55,26 +57,40 @@ Public Class Form1Tests
         Return captions
     End Function
 
+    Private Function Results() As String()
+        Return {Shows("Odpor_Text"), Shows("Vikon_Text")}
+    End Function
+
+    ''' <summary>
+    ''' Chooses the wiring type and colour, types the supply voltage (and the count, unless Nothing),
+    ''' presses that type's calculate button and returns the captions of the message boxes it showed.
+    ''' </summary>
+    Private Function Calculate(ByVal wiring As Integer, ByVal colour As Integer, ByVal supply As String, ByVal count As String) As List(Of String)
+        Pick("ComboBox1", wiring)
+        Pick(colourLists(wiring), colour)
+        Type("V_Zdroj_Text", supply)
+        If count IsNot Nothing Then Type("Pocet_LED_Text", count)
+        Return PressClosingMessages(calculateButtons(wiring))
+    End Function
+
     <Fact>
     Public Sub Start_OffersTheWiringTypesAndHidesTheInputs()
         Assert.Equal("LED Kalkulačka", form.Text)
         Assert.Equal({"Standardní", "Sériové", "Paralelní"}, CType(form.Controls("ComboBox1"), ComboBox).Items.Cast(Of String)())
-        For Each name In {"V_Zdroj_Text", "U_LED_Text", "I_LED_Text", "Pocet_LED_Text", "Standart_Vypocitej", "Seriovi_Vypocitej", "Paralelni_Vypocitej"}
+        For Each name In {"V_Zdroj_Text", "U_LED_Text", "I_LED_Text", "Pocet_LED_Text"}.Concat(calculateButtons)
             Assert.False(Shown(name), name)
         Next
     End Sub
 
     <Fact>
     Public Sub WiringType_ShowsItsOwnColoursButtonAndPictureOnly()
-        Dim combos = {"Standartni_Combo", "Seriove_Combo", "Paralelni_Combo"}
-        Dim buttons = {"Standart_Vypocitej", "Seriovi_Vypocitej", "Paralelni_Vypocitej"}
         Dim pictures = {"Standart", "Seriove", "Paralelni"}
         ' Standardní comes last, so that it must hide what Paralelní showed.
         For Each chosen In {1, 2, 0}
             Pick("ComboBox1", chosen)
             For other = 0 To 2
-                Assert.Equal(other = chosen, Shown(combos(other)))
-                Assert.Equal(other = chosen, Shown(buttons(other)))
+                Assert.Equal(other = chosen, Shown(colourLists(other)))
+                Assert.Equal(other = chosen, Shown(calculateButtons(other)))
             Next
             Assert.Equal({pictures(chosen)}, ShownPictures())
             Assert.True(Shown("V_Zdroj_Text"))
@@ -85,7 +101,6 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Colour_FillsItsTypicalValuesAndShowsItsPictureAlone()
-        Dim combos = {"Standartni_Combo", "Seriove_Combo", "Paralelni_Combo"}
         Dim pictures = {
             {"Standart_Bila", "Standart_Cervena", "Standart_Modra", "Standart_Oranzova", "Standart_Zelena", "Standart_Zluta"},
             {"Seriove_Bile", "Seriove_Cervene", "Seriove_Modre", "Seriove_Oranzove", "Seriove_Zelene", "Seriove_Zlute"},
@@ -95,7 +110,7 @@ Public Class Form1Tests
         For chosen = 0 To 2
             Pick("ComboBox1", chosen)
             For colour = 0 To 5
-                Pick(combos(chosen), colour)
+                Pick(colourLists(chosen), colour)
                 Assert.Equal(volts(colour), Shows("U_LED_Text"))
                 Assert.Equal(milliamps(colour), Shows("I_LED_Text"))
                 Assert.Equal({pictures(chosen, colour)}, ShownPictures())
@@ -105,48 +120,29 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Standard_GivesResistorAndPowerForOneLed()
-        Pick("ComboBox1", 0)
-        Pick("Standartni_Combo", 0)
-        Type("V_Zdroj_Text", "12")
-        Assert.Empty(PressClosingMessages("Standart_Vypocitej"))
-        Assert.Equal("425  Ω", Shows("Odpor_Text"))
-        Assert.Equal("0,17  W", Shows("Vikon_Text"))
+        Assert.Empty(Calculate(0, 0, "12", Nothing))
+        Assert.Equal({"425  Ω", "0,17  W"}, Results())
     End Sub
 
     <Fact>
     Public Sub Series_AddsTheLedDropsUp()
-        Pick("ComboBox1", 1)
-        Pick("Seriove_Combo", 0)
-        Type("V_Zdroj_Text", "12")
-        Type("Pocet_LED_Text", "3")
-        Assert.Empty(PressClosingMessages("Seriovi_Vypocitej"))
-        Assert.Equal("75  Ω", Shows("Odpor_Text"))
-        Assert.Equal("0,03  W", Shows("Vikon_Text"))
+        Assert.Empty(Calculate(1, 0, "12", "3"))
+        Assert.Equal({"75  Ω", "0,03  W"}, Results())
     End Sub
 
     <Fact>
     Public Sub Parallel_AddsTheLedCurrentsUp()
-        Pick("ComboBox1", 2)
-        Pick("Paralelni_Combo", 1)
-        Type("V_Zdroj_Text", "5")
-        Type("Pocet_LED_Text", "3")
-        Assert.Empty(PressClosingMessages("Paralelni_Vypocitej"))
-        Assert.Equal("51,6666666666667  Ω", Shows("Odpor_Text"))
-        Assert.Equal("0,186  W", Shows("Vikon_Text"))
+        Assert.Empty(Calculate(2, 1, "5", "3"))
+        Assert.Equal({"51,6666666666667  Ω", "0,186  W"}, Results())
     End Sub
 
     <Fact>
     Public Sub EmptyBoxes_ShowOneErrorEachAndKeepTheEarlierResults()
-        Pick("ComboBox1", 1)
-        Pick("Seriove_Combo", 0)
-        Type("V_Zdroj_Text", "12")
-        Type("Pocet_LED_Text", "3")
-        Assert.Empty(PressClosingMessages("Seriovi_Vypocitej"))
+        Assert.Empty(Calculate(1, 0, "12", "3"))
         Type("V_Zdroj_Text", "")
         Type("Pocet_LED_Text", "")
         Assert.Equal({"Error", "Error"}, PressClosingMessages("Seriovi_Vypocitej"))
-        Assert.Equal("75  Ω", Shows("Odpor_Text"))
-        Assert.Equal("0,03  W", Shows("Vikon_Text"))
+        Assert.Equal({"75  Ω", "0,03  W"}, Results())
     End Sub
 
 End Class
