@@ -920,10 +920,10 @@ Public Class Form1
 
         Catch ex As Exception
 
-            ' Every exception lands here, but a message appears only for a box that is empty.
-            ' Several empty boxes give one message box each, in this order. Text that is not empty
-            ' but does not convert to a number shows no message. The result labels then keep their
-            ' earlier text, because every conversion runs before Odpor_Text is assigned.
+            ' Every exception lands here. Each empty box gives one message box, in this order; when
+            ' no box is empty, a box holds text that does not convert to a number, and one message
+            ' says so. The result labels then keep their earlier text, because every conversion
+            ' runs before Odpor_Text is assigned.
             If V_Zdroj_Text.Text = "" Then
 
                 MessageBox.Show("Není zadáno napětí zdroje!             ", "Error",
@@ -941,6 +941,13 @@ Public Class Form1
             If I_LED_Text.Text = "" Then
 
                 MessageBox.Show("Není zadán proud LED diod!                  ", "Error",
+                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            End If
+
+            If V_Zdroj_Text.Text <> "" And U_LED_Text.Text <> "" And I_LED_Text.Text <> "" Then
+
+                MessageBox.Show("Zadaná hodnota není číslo!                  ", "Error",
                                  MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End If
@@ -1020,6 +1027,13 @@ Public Class Form1
 
             End If
 
+            If V_Zdroj_Text.Text <> "" And U_LED_Text.Text <> "" And I_LED_Text.Text <> "" And Pocet_LED_Text.Text <> "" Then
+
+                MessageBox.Show("Zadaná hodnota není číslo!                  ", "Error",
+                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            End If
+
         End Try
 
     End Sub
@@ -1092,6 +1106,13 @@ Public Class Form1
             If Pocet_LED_Text.Text = "" Then
 
                 MessageBox.Show("Není zadán počet LED diod!                  ", "Error",
+                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            End If
+
+            If V_Zdroj_Text.Text <> "" And U_LED_Text.Text <> "" And I_LED_Text.Text <> "" And Pocet_LED_Text.Text <> "" Then
+
+                MessageBox.Show("Zadaná hodnota není číslo!                  ", "Error",
                                  MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End If

@@ -122,18 +122,26 @@ Public Class Form1Tests
     Public Sub Standard_GivesResistorAndPowerForOneLed()
         Assert.Empty(Calculate(0, 0, "12", Nothing))
         Assert.Equal({"425  Ω", "0,17  W"}, Results())
+        ' A value typed with its unit is not a number.
+        Type("V_Zdroj_Text", "12 V")
+        Assert.Equal({"Error"}, PressClosingMessages("Standart_Vypocitej"))
     End Sub
 
     <Fact>
     Public Sub Series_AddsTheLedDropsUp()
         Assert.Empty(Calculate(1, 0, "12", "3"))
         Assert.Equal({"75  Ω", "0,03  W"}, Results())
+        ' A decimal point where the Czech format has a comma.
+        Type("U_LED_Text", "3.5")
+        Assert.Equal({"Error"}, PressClosingMessages("Seriovi_Vypocitej"))
     End Sub
 
     <Fact>
     Public Sub Parallel_AddsTheLedCurrentsUp()
         Assert.Empty(Calculate(2, 1, "5", "3"))
         Assert.Equal({"51,6666666666667  Ω", "0,186  W"}, Results())
+        Type("Pocet_LED_Text", "tři")
+        Assert.Equal({"Error"}, PressClosingMessages("Paralelni_Vypocitej"))
     End Sub
 
     <Fact>
