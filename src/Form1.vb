@@ -886,7 +886,7 @@ Public Class Form1
             Dim dProudNaDioduEl As Double
 
             Dim dUZdoju As Double
-            Dim dUdiodTotal As Double
+            Dim dUDiody As Double
             Dim dUOdTot As Double
             Dim dOdpor As String
             Dim dVykon As String
@@ -894,7 +894,7 @@ Public Class Form1
             ' These assignments turn text into Double implicitly, which compiles only while Option
             ' Strict is off. With it on, each one needs an explicit conversion.
             dUZdoju = V_Zdroj_Text.Text
-            dUdiodTotal = U_LED_Text.Text
+            dUDiody = U_LED_Text.Text
 
             ' The current is typed in milliamperes, as the mA label beside the box shows, so
             ' dividing by 1000 gives amperes: 20 becomes 0.02. The text becomes a number through
@@ -903,7 +903,7 @@ Public Class Form1
             ' Ohm's law applied to the voltage left over for the resistor. Example: a 12 V supply,
             ' a 3.5 V LED and 20 mA give (12 - 3.5) / 0.02 = 425 Ω. A current of 0 gives Infinity
             ' rather than an exception, so the Catch below does not run for it.
-            dOdpor = (dUZdoju - dUdiodTotal) / dProudNaDiodu
+            dOdpor = (dUZdoju - dUDiody) / dProudNaDiodu
 
             Odpor_Text.Text = dOdpor & "  Ω"
 
@@ -969,13 +969,13 @@ Public Class Form1
             Dim dProudNaDioduEl As Double
             Dim dPocetDiod As Double
             Dim dUZdoju As Double
-            Dim dUdiodTotal As Double
+            Dim dUDiody As Double
             Dim dUOdTot As Double
             Dim dVykon As String
             Dim dOdpor As String
 
             dUZdoju = V_Zdroj_Text.Text
-            dUdiodTotal = U_LED_Text.Text
+            dUDiody = U_LED_Text.Text
 
             dProudNaDiodu = I_LED_Text.Text / 1000
             dPocetDiod = Pocet_LED_Text.Text
@@ -983,7 +983,7 @@ Public Class Form1
             ' the voltage term uses the count. Example: a 12 V supply and three 3.5 V LEDs at 20
             ' mA give (12 - 10.5) / 0.02 = 75 Ω. If the drops add up to more than the supply, the
             ' result is negative and is shown as it is.
-            dOdpor = (dUZdoju - dUdiodTotal * dPocetDiod) / dProudNaDiodu
+            dOdpor = (dUZdoju - dUDiody * dPocetDiod) / dProudNaDiodu
 
             Odpor_Text.Text = dOdpor & "  Ω"
 
@@ -1047,16 +1047,16 @@ Public Class Form1
 
             '---Paralelní zapojení---
             Dim dProudNaDiodu As String
-            Dim dProudNaDioduEl As Double
+            Dim dProudCelkem As Double
             Dim dPocetDiod As Double
             Dim dUZdoju As Double
-            Dim dUdiodTotal As Double
+            Dim dUDiody As Double
             Dim dUOdTot As Double
             Dim dVykon As String
             Dim dOdpor As String
 
             dUZdoju = V_Zdroj_Text.Text
-            dUdiodTotal = U_LED_Text.Text
+            dUDiody = U_LED_Text.Text
 
             dProudNaDiodu = I_LED_Text.Text / 1000
             dPocetDiod = Pocet_LED_Text.Text
@@ -1065,7 +1065,7 @@ Public Class Form1
             ' give (5 - 1.9) / (0.02 * 3) = 3.1 / 0.06, about 51.67 Ω. A count of 0 makes the
             ' divisor zero. Double division then yields Infinity or NaN instead of throwing, so
             ' the Catch does not run and that value is shown.
-            dOdpor = (dUZdoju - dUdiodTotal) / (dProudNaDiodu * dPocetDiod)
+            dOdpor = (dUZdoju - dUDiody) / (dProudNaDiodu * dPocetDiod)
 
             ' Concatenation formats the number in the current culture without rounding, so a
             ' result like the 51.67 Ω example appears as 51.6666666666667.
@@ -1074,9 +1074,9 @@ Public Class Form1
             dUOdTot = V_Zdroj_Text.Text - U_LED_Text.Text
             ' The combined current of all the LEDs flows through the resistor. With 20 mA and 3
             ' LEDs that is 0.06 A, and with the 3.1 V drop from the example the power is 0.186 W.
-            dProudNaDioduEl = I_LED_Text.Text * dPocetDiod / 1000
+            dProudCelkem = I_LED_Text.Text * dPocetDiod / 1000
 
-            dVykon = dUOdTot * dProudNaDioduEl
+            dVykon = dUOdTot * dProudCelkem
 
             Vikon_Text.Text = dVykon & "  W"
 
